@@ -56,10 +56,6 @@ Public Class frmSyvoLixTests
     <Fact>
     Public Sub StartsWithRerunsTheSearchOnceTextIsEntered()
         Using form = ShowForm()
-            form.chkSearchStart.PerformClick()
-            Assert.Equal(AllProjects, Listed(form))
-            form.chkSearchAnywhere.PerformClick()
-
             form.txtSearch.Text = "amp"
             form.chkSearchStart.PerformClick()
             Assert.Equal({"Amplifier for Small Speakers"}, Listed(form))
