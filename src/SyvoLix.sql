@@ -1,5 +1,5 @@
--- The projects index: each project's description and the month of each of its parts, dated the
--- 1st of that month; a project with fewer than seven parts leaves the rest empty.
+-- The projects index: each project's description and the date of each of its parts, shown by its
+-- month; a project with fewer than seven parts leaves the rest empty.
 CREATE TABLE "TORSAREL - Constructional Projects" (
     ID INTEGER PRIMARY KEY,
     Description TEXT NOT NULL,
@@ -18,7 +18,7 @@ INSERT INTO "TORSAREL - Constructional Projects" (ID, Description, "Part 1", "Pa
     (3, 'Bench Power Supply', '1992-04-01 00:00:00', NULL, NULL, NULL, NULL, NULL, NULL),
     (4, 'Digital Clock', '1993-02-01 00:00:00', NULL, NULL, NULL, NULL, NULL, NULL),
     (5, 'Guitar Pre-amp', '1993-11-01 00:00:00', '1993-12-01 00:00:00', '1994-01-01 00:00:00', NULL, NULL, NULL, NULL),
-    (6, 'Sampling Oscilloscope', '1994-06-01 00:00:00', '1994-07-01 00:00:00', '1994-08-01 00:00:00', '1994-09-01 00:00:00', '1994-10-01 00:00:00', '1994-11-01 00:00:00', '1994-12-01 00:00:00'),
+    (6, 'Sampling Oscilloscope', '1994-06-01 00:00:00', '1994-07-01 00:00:00', '1994-08-01 00:00:00', '1994-09-01 00:00:00', '1994-10-01 00:00:00', '1994-11-01 00:00:00', '1994-12-31 00:00:00'),
     (7, 'Model Train Controller', '1995-05-01 00:00:00', NULL, NULL, NULL, NULL, NULL, NULL),
     (8, 'Stereo Valve Amplifier', '1996-09-01 00:00:00', '1996-10-01 00:00:00', NULL, NULL, NULL, NULL, NULL),
     (9, 'Burglar Alarm', '1996-12-01 00:00:00', NULL, NULL, NULL, NULL, NULL, NULL),

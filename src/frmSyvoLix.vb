@@ -104,8 +104,8 @@ Public Class frmSyvoLix
                 searchYear = CStr(1992 + cboYear.SelectedIndex)
                 searchMonth = CStr(cboMonth.SelectedIndex + 1)
                 ' Dates are built as day/month/year with an unpadded month, so March 1992 (indices
-                ' 2 and 0) gives "01/3/1992 00:00:00" to "28/3/1992 00:00:00".
-                Me.daSyvoLix.SearchByDate(Me.dsSyvoLix._TORSAREL___Constructional_Projects, "01/" & searchMonth & "/" & searchYear & " 00:00:00", "28/" & searchMonth & "/" & searchYear & " 00:00:00")
+                ' 2 and 0) gives "01/3/1992 00:00:00" to "31/3/1992 00:00:00", the month's last day.
+                Me.daSyvoLix.SearchByDate(Me.dsSyvoLix._TORSAREL___Constructional_Projects, "01/" & searchMonth & "/" & searchYear & " 00:00:00", Date.DaysInMonth(CInt(searchYear), CInt(searchMonth)) & "/" & searchMonth & "/" & searchYear & " 00:00:00")
             End If
         End If
     End Sub

@@ -119,8 +119,8 @@ Public Class frmSyvoLixTests
     End Sub
 
     ''' <summary>
-    ''' A month's search holds parts dated its 1st but not the next month's 1st, and reads every
-    ''' part, up to Part 7.
+    ''' A month's search holds parts dated its 1st to its last day but not the next month's 1st,
+    ''' and reads every part, up to Part 7 (dated 31 December 1994).
     ''' </summary>
     <Fact>
     Public Sub SearchByDateKeepsToTheMonthAndReadsEveryPart()
