@@ -84,6 +84,11 @@ Public Class frmSyvoLixTests
             Assert.False(form.pnlSearchByDescription.Visible Or form.lblSearchDescriptionInfo.Visible)
             SearchByDate(form, 4, 1992)
             Assert.Equal({"Headphone Amplifier", "Bench Power Supply"}, Listed(form))
+            ' A letter typed in the month list picks the month it begins, and no other text.
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.cboMonth, New Object() {New KeyPressEventArgs("D"c)})
+            form.cboYear.SelectedIndex = 1996 - 1992
+            form.btnSearch.PerformClick()
+            Assert.Equal({"Burglar Alarm"}, Listed(form))
 
             form.chkSearchByDescription.PerformClick()
             Assert.True(form.pnlSearchByDescription.Visible And form.lblSearchDescriptionInfo.Visible)
