@@ -18,8 +18,9 @@ Public Class frmSyvoLixTests
         Return form.dsSyvoLix._TORSAREL___Constructional_Projects.Rows.Cast(Of DataRow)().Select(Function(row) CStr(row("Description"))).ToArray()
     End Function
 
-    Private Shared Sub PressKey(ByVal control As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {New KeyEventArgs(key)})
+    ''' <summary>Calls the control's own key handler, OnKeyDown or OnKeyPress, as a key does.</summary>
+    Private Shared Sub PressKey(ByVal control As Control, ByVal handler As String, ByVal key As EventArgs)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {key})
     End Sub
 
     Private Shared Sub SearchByDate(ByVal form As frmSyvoLix, ByVal month As Integer, ByVal year As Integer)
@@ -68,10 +69,10 @@ Public Class frmSyvoLixTests
     Public Sub EnterSearchesOrListsEveryProjectOnAnEmptyBox()
         Using form = ShowForm()
             form.txtSearch.Text = "clock"
-            PressKey(form.txtSearch, Keys.Enter)
+            PressKey(form.txtSearch, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.Equal({"Digital Clock"}, Listed(form))
             form.txtSearch.Text = ""
-            PressKey(form.txtSearch, Keys.Enter)
+            PressKey(form.txtSearch, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.Equal(AllProjects, Listed(form))
         End Using
     End Sub
@@ -85,7 +86,7 @@ Public Class frmSyvoLixTests
             SearchByDate(form, 4, 1992)
             Assert.Equal({"Headphone Amplifier", "Bench Power Supply"}, Listed(form))
             ' A letter typed in the month list picks the month it begins, and no other text.
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.cboMonth, New Object() {New KeyPressEventArgs("D"c)})
+            PressKey(form.cboMonth, "OnKeyPress", New KeyPressEventArgs("D"c))
             form.cboYear.SelectedIndex = 1996 - 1992
             form.btnSearch.PerformClick()
             Assert.Equal({"Burglar Alarm"}, Listed(form))
