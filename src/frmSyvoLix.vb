@@ -1,6 +1,6 @@
 Public Class frmSyvoLix
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSyvoLix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so this load and every search replace the table's rows.
         Me.daSyvoLix.Fill(Me.dsSyvoLix._TORSAREL___Constructional_Projects)
         ' Format the date columns

@@ -7,7 +7,7 @@ Public Class frmSyvoLixTests
     Private Shared ReadOnly AllProjects As String() = {"Amplifier for Small Speakers", "Headphone Amplifier", "Bench Power Supply", "Digital Clock", "Guitar Pre-amp", "Sampling Oscilloscope", "Model Train Controller", "Stereo Valve Amplifier", "Burglar Alarm", "Camping Lamp"}
     Private Shared ReadOnly ProjectsWithAmp As String() = {"Amplifier for Small Speakers", "Headphone Amplifier", "Guitar Pre-amp", "Sampling Oscilloscope", "Stereo Valve Amplifier", "Camping Lamp"}
 
-    ''' <summary>Shows the form so that Form1_Load fills it.</summary>
+    ''' <summary>Shows the form so that frmSyvoLix_Load fills it.</summary>
     Private Shared Function ShowForm() As frmSyvoLix
         Dim form As New frmSyvoLix()
         form.Show()
