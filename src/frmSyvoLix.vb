@@ -4,23 +4,15 @@ Public Class frmSyvoLix
         ' ClearBeforeFill is set, so this load and every search replace the table's rows.
         Me.daSyvoLix.Fill(Me.dsSyvoLix._TORSAREL___Constructional_Projects)
         ' Format the date columns
-        Dim formCol As DataGridViewColumn
         ' Indices 2 to 8 are the Part 1 to Part 7 columns in their designer order, after ID and
         ' Description, so reordering the grid's columns moves this formatting.
-        formCol = dgdSyvoLix.Columns(2)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
-        formCol = dgdSyvoLix.Columns(3)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
-        formCol = dgdSyvoLix.Columns(4)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
-        formCol = dgdSyvoLix.Columns(5)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
-        formCol = dgdSyvoLix.Columns(6)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
-        formCol = dgdSyvoLix.Columns(7)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
-        formCol = dgdSyvoLix.Columns(8)
-        formCol.DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(2).DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(3).DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(4).DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(5).DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(6).DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(7).DefaultCellStyle.Format = "MMM yyyy"
+        dgdSyvoLix.Columns(8).DefaultCellStyle.Format = "MMM yyyy"
 
         ' Search turns these indexes straight into a year and a month, so each list must start
         ' with an entry chosen.
