@@ -106,7 +106,7 @@ Public Class frmSyvoLix
     ''' A lone "%" matches every description.
     ''' </summary>
     Private Sub ShowAll()
-        ' Text box is cleared because if a search is performed by year after a seach by description there
+        ' Text box is cleared because if a search is performed by year after a search by description there
         ' is a problem with the search not being carried out and the Show All returning nothing.
         Me.daSyvoLix.SearchByDescription(Me.dsSyvoLix._TORSAREL___Constructional_Projects, "%")
         txtSearch.Text = ""
